@@ -178,15 +178,15 @@ Public Class Dialog6
 
     End Sub
     Sub stirrups()
-        ' Count is the ceiling of 0.5 · q9 · span + 0.5 · q11 · span. For q9 = 5, q11 = 7 and span
-        ' 4.1: 10.25 + 14.35 = 24.6, giving 25.
-        Label31.Text = Int((0.5) * rft_q(9) * Val(TextBox7.Text) + 0.5 * rft_q(11) * Val(Me.TextBox7.Text)).ToString
-        If (0.5) * rft_q(9) * Val(TextBox7.Text) + 0.5 * rft_q(11) * Val(Me.TextBox7.Text) > Val(Label31.Text) Then Label31.Text = Val(Label31.Text) + 1
-        ' With equal rates the count becomes the ceiling of q9 · span + 1. For q9 = 5 and span 4
-        ' that is 21.
+        ' Count is the ceiling of 0.5 · q9 · span + 0.5 · q11 · span, over the middle span
+        ' (TextBox5). For q9 = 5, q11 = 7 and span 4.1: 10.25 + 14.35 = 24.6, giving 25.
+        Label31.Text = Int((0.5) * rft_q(9) * Val(TextBox5.Text) + 0.5 * rft_q(11) * Val(Me.TextBox5.Text)).ToString
+        If (0.5) * rft_q(9) * Val(TextBox5.Text) + 0.5 * rft_q(11) * Val(Me.TextBox5.Text) > Val(Label31.Text) Then Label31.Text = Val(Label31.Text) + 1
+        ' With equal rates the count becomes the ceiling of q9 · span + 1. For q9 = 5 and a middle
+        ' span of 6 that is 31.
         If rft_q(9) = rft_q(11) Then
-            Label31.Text = Int(rft_q(9) * Val(TextBox7.Text) + 1).ToString
-            If Val(Label31.Text) < rft_q(9) * Val(TextBox7.Text) + 1 Then Label31.Text = Val(Label31.Text) + 1
+            Label31.Text = Int(rft_q(9) * Val(TextBox5.Text) + 1).ToString
+            If Val(Label31.Text) < rft_q(9) * Val(TextBox5.Text) + 1 Then Label31.Text = Val(Label31.Text) + 1
         End If
         ' Copied here because the next line replaces Label31 with a sentence.
         Label47.Text = Val(Label31.Text)
