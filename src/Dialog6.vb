@@ -359,7 +359,7 @@ Public Class Dialog6
     End Sub
 
     Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
-        Process.Start("iexplore.exe", Application.StartupPath & "\how.mht")
+        Process.Start("iexplore.exe", IO.Path.Combine(Application.StartupPath, "how.mht"))
     End Sub
     Private Function GetFormImage(ByVal include_borders As _
         Boolean) As Bitmap
@@ -370,8 +370,8 @@ Public Class Dialog6
         Dim bm_all As New Bitmap(wid, hgt)
 
         ' Draw the Form on the Bitmap.
-        Me.DrawToBitmap(bm_all, _
-            New Rectangle(0, 0, wid, hgt))
+        ' Taken from the screen: Mono's DrawToBitmap paints none of the form's controls.
+        Graphics.FromImage(bm_all).CopyFromScreen(Me.Location, Point.Empty, bm_all.Size)
 
 
         ' See whether we want to use the whole Bitmap or
