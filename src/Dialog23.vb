@@ -150,7 +150,8 @@ Public Class Dialog23
         Dim wid As Integer = Me.Width
         Dim hgt As Integer = Me.Height
         Dim full_form_bm As New Bitmap(wid, hgt)
-        ' Taken from the screen: Mono's DrawToBitmap paints none of the form's controls.
+        ' Taken from the screen once it is repainted: Mono's DrawToBitmap paints none of the controls.
+        Application.DoEvents()
         Graphics.FromImage(full_form_bm).CopyFromScreen(Me.Location, Point.Empty, full_form_bm.Size)
 
         ' See if we want to include the borders.

@@ -164,7 +164,8 @@ Public Class Dialog24
         Dim hgt As Integer = Me.Height
         ' This bitmap covers the whole window, including the title bar and borders.
         Dim bm1 As New Bitmap(wid, hgt)
-        ' Taken from the screen: Mono's DrawToBitmap paints none of the form's controls.
+        ' Taken from the screen once it is repainted: Mono's DrawToBitmap paints none of the controls.
+        Application.DoEvents()
         Graphics.FromImage(bm1).CopyFromScreen(Me.Location, Point.Empty, bm1.Size)
 
         ' See if we want to keep the borders.

@@ -370,7 +370,8 @@ Public Class Dialog6
         Dim bm_all As New Bitmap(wid, hgt)
 
         ' Draw the Form on the Bitmap.
-        ' Taken from the screen: Mono's DrawToBitmap paints none of the form's controls.
+        ' Taken from the screen once it is repainted: Mono's DrawToBitmap paints none of the controls.
+        Application.DoEvents()
         Graphics.FromImage(bm_all).CopyFromScreen(Me.Location, Point.Empty, bm_all.Size)
 
 

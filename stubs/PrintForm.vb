@@ -25,7 +25,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
             Dim fileName As String = PrintFileName
             If String.IsNullOrEmpty(fileName) Then fileName = DocumentName & ".png"
-            printForm.Refresh()
+            Application.DoEvents()
             Using page As New Bitmap(printForm.ClientSize.Width, printForm.ClientSize.Height)
                 Graphics.FromImage(page).CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, page.Size)
                 page.Save(fileName, Imaging.ImageFormat.Png)

@@ -7,7 +7,8 @@ Public Class CaptureAndHelpTests
         Dim screen As Form = If(dialog = 6, New Dialog6, If(dialog = 23, CType(New Dialog23, Form), New Dialog24))
         screen.Show()
         Pump(300)
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        ' An empty folder: Mono's file dialog can hang while it makes thumbnails of the pictures in a folder.
+        Dim file As String = IO.Path.Combine(NewWorkingFolder(), "picture.png")
         WithModal(Sub() ToolsItem(screen, "Saving a Picture").PerformClick(),
                   Sub(window)
                       Dim capture As frmShowCapture = window

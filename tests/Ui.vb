@@ -16,9 +16,10 @@ Module Ui
 
     ' Runs act, which opens a modal window, hands that window to onModal, then closes it.
     Sub WithModal(ByVal act As Action, ByVal onModal As Action(Of Form))
+        Dim before() As Form = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim tick As New Timer With {.Interval = 200}
         AddHandler tick.Tick, Sub()
-                                  Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal And f.Visible)
+                                  Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal And f.Visible And Not before.Contains(f))
                                   If box Is Nothing Then Return
                                   tick.Stop()
                                   onModal(box)
