@@ -50,5 +50,7 @@ Public Class DatabaseTests
         send.PerformClick()
         Assert.True(IO.File.Exists(IO.Path.Combine(folder, "document.png")))
         Assert.True(send.Visible)
+        CType(details.CancelButton, Button).PerformClick()
+        Assert.NotSame(cases, Shown(Of Dialog19)())
     End Sub
 End Class

@@ -55,6 +55,13 @@ Public Class Dialog6Tests
         Assert.Equal("1.86", d6.Label50.Text)
         Assert.Equal({"6.8", "2", "12"}, {d6.Label51.Text, d6.Label52.Text, d6.Label53.Text})
         Assert.True(d6.Button2.Enabled)
+
+        Dim folder As String = NewWorkingFolder()
+        Pump(300)
+        d6.OK_Button.PerformClick()
+        Assert.True(IO.File.Exists(IO.Path.Combine(folder, "document.png")))
+        Assert.True(d6.Button2.Visible)
+        Assert.Equal("OK", d6.OK_Button.Text)
     End Sub
 
     <Fact>
