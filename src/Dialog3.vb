@@ -79,6 +79,9 @@ Public Class Dialog3
         Me.Hide()
     End Sub
     Private Sub Dialog3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Results are written to the labels and read back with Val, which takes only "." as the
+        ' decimal point, so numbers are written in the invariant culture.
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         For Each L As Control In Controls
             If TypeOf L Is Label Or TypeOf L Is RadioButton Or TypeOf L Is TableLayoutPanel Or TypeOf L Is GroupBox Then
                 L.BackColor = Color.Transparent

@@ -227,6 +227,9 @@ Public Class Dialog6
 
 
     Private Sub Dialog6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Results are written to the labels and read back with Val, which takes only "." as the
+        ' decimal point, so numbers are written in the invariant culture.
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         Label56.Text = Text + " and breadth of beam = " + breadth.ToString + " m"
         ' Overrides the designer default of Checked.
         chkIncludeBorders.Checked = False

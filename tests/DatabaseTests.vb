@@ -3,6 +3,8 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub MiddleSpanSendsItsFiveRowsWithTheRepetitionOnce()
+        ' Also where the culture writes a decimal comma, which Val does not read.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         NewDatabase()
         Dialog6Tests.SetModel(5, 5)
         Dim d6 As Dialog6 = Dialog6Tests.Entered(1, "0.7")

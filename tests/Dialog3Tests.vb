@@ -11,6 +11,8 @@ Public Class Dialog3Tests
 
     <Fact>
     Public Sub OkComputesTheBarLengthsRoundedAndTurnsToPrint()
+        ' Also where the culture writes a decimal comma, which Val does not read.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Dim d3 As Dialog3 = Entered("0.3", "0.2", "5", "0.3", "6", "0.2", "5", "45", "0.6")
         d3.OK_Button.PerformClick()
         Assert.Equal("5.55", d3.Label6.Text)
