@@ -138,6 +138,12 @@ Public Class Dialog6
                 Label52.Text = sharankage_no.ToString
                 Label53.Text = sharankage_dia.ToString
                 Label54.Text = Text + " Side Bars "
+            Else
+                ' No side bars: those of an earlier calculation go, so none is saved.
+                Label51.Text = ""
+                Label52.Text = ""
+                Label53.Text = ""
+                Label54.Text = ""
             End If
 
             ' Saving is allowed once per calculation; 1352 disables it again.
@@ -256,8 +262,8 @@ Public Class Dialog6
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' bottom back
         Dim SQL1, SQL2, SQL3, SQL4, SQL5, Cmd1, Cmd2, Cmd3, Cmd4, Cmd5 As String
-        ' This local connection is used for all five inserts. Each insert opens and closes it,
-        ' then refills DataSet1 with "Select * from db".
+        ' This local connection is used for every insert (the side-bar row only when there are side
+        ' bars). Each insert opens and closes it, then refills DataSet1 with "Select * from db".
         Dim Conn As New OleDbConnection(ConStr)
 
         Dim mycommand As New OleDbCommand
@@ -320,20 +326,22 @@ Public Class Dialog6
         DataSet1.Clear()
         adp.Fill(DataSet1, "db")
 
-        Conn.Open()
-        SQL4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-        Cmd4 = " values (?,?,?,?,?)"
-        mycommand.CommandText = SQL4 & Cmd4
-        mycommand.Parameters.Clear()
-        mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label51.Text)))
-        mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label52.Text)))
-        mycommand.Parameters.AddWithValue("@title", Trim(Label54.Text))
-        mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label53.Text)))
-        mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
-        mycommand.ExecuteNonQuery()
-        Conn.Close()
-        DataSet1.Clear()
-        adp.Fill(DataSet1, "db")
+        If Label54.Text <> "" Then
+            Conn.Open()
+            SQL4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+            Cmd4 = " values (?,?,?,?,?)"
+            mycommand.CommandText = SQL4 & Cmd4
+            mycommand.Parameters.Clear()
+            mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label51.Text)))
+            mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label52.Text)))
+            mycommand.Parameters.AddWithValue("@title", Trim(Label54.Text))
+            mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label53.Text)))
+            mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
+            mycommand.ExecuteNonQuery()
+            Conn.Close()
+            DataSet1.Clear()
+            adp.Fill(DataSet1, "db")
+        End If
 
         ' stirrup record
         Conn.Open()

@@ -76,13 +76,20 @@ Public Class Dialog6Tests
     End Sub
 
     <Theory>
-    <InlineData("0.7", "6.8")>
-    <InlineData("0.69", "")>
-    Public Sub SideBarsOnlyFromTheRulesHeightOn(ByVal height As String, ByVal sideBarLength As String)
+    <InlineData("0.7", "6.8", 5)>
+    <InlineData("0.69", "", 4)>
+    Public Sub SideBarsOnlyFromTheRulesHeightOnEvenAfterADeeperBeam(ByVal height As String, ByVal sideBarLength As String, ByVal rowsSent As Integer)
+        NewDatabase()
+        NewWorkingFolder()
         SetModel(5, 5)
-        Dim d6 As Dialog6 = Entered(1, height)
+        Dim d6 As Dialog6 = Entered(1, "0.8")
+        d6.OK_Button.PerformClick()
+        d6.OK_Button.PerformClick()
+        d6.TextBox9.Text = height
         d6.OK_Button.PerformClick()
         Assert.Equal(sideBarLength, d6.Label51.Text)
+        WithModal(Sub() d6.Button2.PerformClick(), Sub(box) Return)
+        Assert.Equal(rowsSent, RowsShownBy(d6.OpenDatabaseToolStripMenuItem).Length)
     End Sub
 
     <Theory>
