@@ -29,79 +29,83 @@ Public Class Dialog24
             insertcommand.CommandType = CommandType.Text
             DataAdapter = New OleDbDataAdapter(SQlstr, InsertConn)
 
-            InsertConn.Open()
-            ' OLE DB binds "?" placeholders by position, not by name, so the AddWithValue calls
-            ' must follow the column order bar_Len, bar_number, title, bar_dia, bar_repetion.
-            SQLStr1 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-            values = " values (?, ?, ?, ?, ?)"
-            insertcommand.CommandText = SQLStr1 + values
-            insertcommand.Parameters.Clear()
-            ' Val yields 0 for empty or non-numeric text, so a blank label is stored as "0". CStr
-            ' passes the number on as a string.
-            insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label1.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label2.Text)))
-            ' Rows one and two share title Label6 and diameter Label5. Rows three and four share
-            ' Label12 and Label11. All four rows take their repetition from Label15.
-            insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text).ToString)
-            insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label5.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
-            ' If this throws, rows already inserted stay in the table and the remaining ones are
-            ' not attempted.
-            insertcommand.ExecuteNonQuery()
-            InsertConn.Close()
+            Try
+                InsertConn.Open()
+                ' OLE DB binds "?" placeholders by position, not by name, so the AddWithValue calls
+                ' must follow the column order bar_Len, bar_number, title, bar_dia, bar_repetion.
+                SQLStr1 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+                values = " values (?, ?, ?, ?, ?)"
+                insertcommand.CommandText = SQLStr1 + values
+                insertcommand.Parameters.Clear()
+                ' Val yields 0 for empty or non-numeric text, so a blank label is stored as "0". CStr
+                ' passes the number on as a string.
+                insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label1.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label2.Text)))
+                ' Rows one and two share title Label6 and diameter Label5. Rows three and four share
+                ' Label12 and Label11. All four rows take their repetition from Label15.
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label5.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
+                ' If this throws, rows already inserted stay in the table and the remaining ones are
+                ' not attempted.
+                insertcommand.ExecuteNonQuery()
+                InsertConn.Close()
 
-            DataSet1.Clear()
-            ' Fill opens and closes the connection itself, so it works after Close. Each call
-            ' reloads the whole table.
-            DataAdapter.Fill(DataSet1, "db")
+                DataSet1.Clear()
+                ' Fill opens and closes the connection itself, so it works after Close. Each call
+                ' reloads the whole table.
+                DataAdapter.Fill(DataSet1, "db")
 
-            InsertConn.Open()
-            SQLStr2 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-            values2 = " values (?, ?, ?, ?, ?)"
-            insertcommand.CommandText = SQLStr2 + values2
-            insertcommand.Parameters.Clear()
-            insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label3.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label4.Text)))
-            insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text).ToString)
-            insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label5.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
-            insertcommand.ExecuteNonQuery()
-            InsertConn.Close()
+                InsertConn.Open()
+                SQLStr2 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+                values2 = " values (?, ?, ?, ?, ?)"
+                insertcommand.CommandText = SQLStr2 + values2
+                insertcommand.Parameters.Clear()
+                insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label3.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label4.Text)))
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label5.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
+                insertcommand.ExecuteNonQuery()
+                InsertConn.Close()
 
-            DataSet1.Clear()
-            DataAdapter.Fill(DataSet1, "db")
+                DataSet1.Clear()
+                DataAdapter.Fill(DataSet1, "db")
 
-            InsertConn.Open()
-            SQLStr3 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-            values3 = " values (?, ?, ?, ?, ?)"
-            insertcommand.CommandText = SQLStr3 + values3
-            insertcommand.Parameters.Clear()
-            insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label7.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label8.Text)))
-            insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text).ToString)
-            insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label11.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
-            insertcommand.ExecuteNonQuery()
-            InsertConn.Close()
+                InsertConn.Open()
+                SQLStr3 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+                values3 = " values (?, ?, ?, ?, ?)"
+                insertcommand.CommandText = SQLStr3 + values3
+                insertcommand.Parameters.Clear()
+                insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label7.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label8.Text)))
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label11.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
+                insertcommand.ExecuteNonQuery()
+                InsertConn.Close()
 
-            DataSet1.Clear()
-            DataAdapter.Fill(DataSet1, "db")
+                DataSet1.Clear()
+                DataAdapter.Fill(DataSet1, "db")
 
-            InsertConn.Open()
-            SQLStr4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-            values4 = " values (?, ?, ?, ?, ?)"
-            insertcommand.CommandText = SQLStr4 + values4
-            insertcommand.Parameters.Clear()
-            insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label9.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label10.Text)))
-            insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text).ToString)
-            insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label11.Text)))
-            insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
-            insertcommand.ExecuteNonQuery()
-            InsertConn.Close()
+                InsertConn.Open()
+                SQLStr4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+                values4 = " values (?, ?, ?, ?, ?)"
+                insertcommand.CommandText = SQLStr4 + values4
+                insertcommand.Parameters.Clear()
+                insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label9.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label10.Text)))
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label11.Text)))
+                insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
+                insertcommand.ExecuteNonQuery()
+                InsertConn.Close()
 
-            DataSet1.Clear()
-            DataAdapter.Fill(DataSet1, "db")
+                DataSet1.Clear()
+                DataAdapter.Fill(DataSet1, "db")
+            Finally
+                InsertConn.Close()
+            End Try
 
 
             ' Reached only after all four inserts have run.

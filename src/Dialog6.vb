@@ -273,91 +273,95 @@ Public Class Dialog6
         '''' first insertion of record
 
         Dim adp As New OleDbDataAdapter(SQlstr, Conn)
-        Conn.Open()
+        Try
+            Conn.Open()
 
       
-        SQL1 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-        Cmd1 = " values (?,?,?,?,?)"
-        ' OLE DB binds "?" markers by position, so the parameter order must match the column list;
-        ' the names are ignored.
-        mycommand.CommandText = SQL1 & Cmd1
-        mycommand.Parameters.Clear()
-        mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label35.Text)))
-        mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label36.Text)))
-        mycommand.Parameters.AddWithValue("@title", Trim(Label38.Text))
-        mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label37.Text)))
-        mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
-        mycommand.ExecuteNonQuery()
-        Conn.Close()
-        DataSet1.Clear()
-        adp.Fill(DataSet1, "db")
-
-
-        ''' second ins
-        Conn.Open()
-        SQL2 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-        Cmd2 = " values (?,?,?,?,?)"
-        mycommand.CommandText = SQL2 & Cmd2
-        mycommand.Parameters.Clear()
-        mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label39.Text)))
-        mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label40.Text)))
-        mycommand.Parameters.AddWithValue("@title", Trim(Label42.Text))
-        mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label41.Text)))
-        mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
-        mycommand.ExecuteNonQuery()
-        Conn.Close()
-        DataSet1.Clear()
-        adp.Fill(DataSet1, "db")
-
-
-        ''' third baick
-        Conn.Open()
-        SQL3 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-        Cmd3 = " values (?,?,?,?,?)"
-        mycommand.CommandText = SQL3 & Cmd3
-        mycommand.Parameters.Clear()
-        mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label43.Text)))
-        mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label44.Text)))
-        mycommand.Parameters.AddWithValue("@title", Trim(Label46.Text))
-        mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label45.Text)))
-        mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
-        mycommand.ExecuteNonQuery()
-        Conn.Close()
-        DataSet1.Clear()
-        adp.Fill(DataSet1, "db")
-
-        If Label54.Text <> "" Then
-            Conn.Open()
-            SQL4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-            Cmd4 = " values (?,?,?,?,?)"
-            mycommand.CommandText = SQL4 & Cmd4
+            SQL1 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+            Cmd1 = " values (?,?,?,?,?)"
+            ' OLE DB binds "?" markers by position, so the parameter order must match the column list;
+            ' the names are ignored.
+            mycommand.CommandText = SQL1 & Cmd1
             mycommand.Parameters.Clear()
-            mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label51.Text)))
-            mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label52.Text)))
-            mycommand.Parameters.AddWithValue("@title", Trim(Label54.Text))
-            mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label53.Text)))
+            mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label35.Text)))
+            mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label36.Text)))
+            mycommand.Parameters.AddWithValue("@title", Trim(Label38.Text))
+            mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label37.Text)))
             mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
             mycommand.ExecuteNonQuery()
             Conn.Close()
             DataSet1.Clear()
             adp.Fill(DataSet1, "db")
-        End If
 
-        ' stirrup record
-        Conn.Open()
-        SQL5 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
-        Cmd5 = " values (?,?,?,?,?)"
-        mycommand.CommandText = SQL5 & Cmd5
-        mycommand.Parameters.Clear()
-        mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label50.Text)))
-        mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label47.Text)))
-        mycommand.Parameters.AddWithValue("@title", Trim(Label49.Text))
-        mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label48.Text)))
-        mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
-        mycommand.ExecuteNonQuery()
-        Conn.Close()
-        DataSet1.Clear()
-        adp.Fill(DataSet1, "db")
+
+            ''' second ins
+            Conn.Open()
+            SQL2 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+            Cmd2 = " values (?,?,?,?,?)"
+            mycommand.CommandText = SQL2 & Cmd2
+            mycommand.Parameters.Clear()
+            mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label39.Text)))
+            mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label40.Text)))
+            mycommand.Parameters.AddWithValue("@title", Trim(Label42.Text))
+            mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label41.Text)))
+            mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
+            mycommand.ExecuteNonQuery()
+            Conn.Close()
+            DataSet1.Clear()
+            adp.Fill(DataSet1, "db")
+
+
+            ''' third baick
+            Conn.Open()
+            SQL3 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+            Cmd3 = " values (?,?,?,?,?)"
+            mycommand.CommandText = SQL3 & Cmd3
+            mycommand.Parameters.Clear()
+            mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label43.Text)))
+            mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label44.Text)))
+            mycommand.Parameters.AddWithValue("@title", Trim(Label46.Text))
+            mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label45.Text)))
+            mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
+            mycommand.ExecuteNonQuery()
+            Conn.Close()
+            DataSet1.Clear()
+            adp.Fill(DataSet1, "db")
+
+            If Label54.Text <> "" Then
+                Conn.Open()
+                SQL4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+                Cmd4 = " values (?,?,?,?,?)"
+                mycommand.CommandText = SQL4 & Cmd4
+                mycommand.Parameters.Clear()
+                mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label51.Text)))
+                mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label52.Text)))
+                mycommand.Parameters.AddWithValue("@title", Trim(Label54.Text))
+                mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label53.Text)))
+                mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
+                mycommand.ExecuteNonQuery()
+                Conn.Close()
+                DataSet1.Clear()
+                adp.Fill(DataSet1, "db")
+            End If
+
+            ' stirrup record
+            Conn.Open()
+            SQL5 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
+            Cmd5 = " values (?,?,?,?,?)"
+            mycommand.CommandText = SQL5 & Cmd5
+            mycommand.Parameters.Clear()
+            mycommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label50.Text)))
+            mycommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label47.Text)))
+            mycommand.Parameters.AddWithValue("@title", Trim(Label49.Text))
+            mycommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label48.Text)))
+            mycommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(ComboBox2.Text)))
+            mycommand.ExecuteNonQuery()
+            Conn.Close()
+            DataSet1.Clear()
+            adp.Fill(DataSet1, "db")
+        Finally
+            Conn.Close()
+        End Try
 
 
         MsgBox("تمت عملية الاضافة في قاعدة البيانات بنجاح")
