@@ -156,7 +156,9 @@ Public Class Dialog23
         Dim full_form_bm As New Bitmap(wid, hgt)
         ' Taken from the screen once it is repainted: Mono's DrawToBitmap paints none of the controls.
         Application.DoEvents()
-        Graphics.FromImage(full_form_bm).CopyFromScreen(Me.Location, Point.Empty, full_form_bm.Size)
+        Using screen As Graphics = Graphics.FromImage(full_form_bm)
+            screen.CopyFromScreen(Me.Location, Point.Empty, full_form_bm.Size)
+        End Using
 
         ' See if we want to include the borders.
         If Include_borders Then
@@ -183,6 +185,8 @@ Public Class Dialog23
         gr.DrawImage(full_form_bm, 0, 0, _
             New Rectangle(dx, dy, wid, hgt), _
             GraphicsUnit.Pixel)
+        gr.Dispose()
+        full_form_bm.Dispose()
         Return client_bm
     End Function
 
@@ -212,6 +216,8 @@ Public Class Dialog23
         Dim hgt As Integer = bm.Height + 2 * frm.picCapturedImage.Top
         frm.ClientSize = New Size(wid, hgt)
         frm.ShowDialog()
+        frm.Dispose()
+        bm.Dispose()
 
         after_print_case()
 

@@ -170,7 +170,9 @@ Public Class Dialog24
         Dim bm1 As New Bitmap(wid, hgt)
         ' Taken from the screen once it is repainted: Mono's DrawToBitmap paints none of the controls.
         Application.DoEvents()
-        Graphics.FromImage(bm1).CopyFromScreen(Me.Location, Point.Empty, bm1.Size)
+        Using screen As Graphics = Graphics.FromImage(bm1)
+            screen.CopyFromScreen(Me.Location, Point.Empty, bm1.Size)
+        End Using
 
         ' See if we want to keep the borders.
         If include_borders Then
@@ -196,6 +198,8 @@ Public Class Dialog24
             ' Copy the part of interest into the new Bitmap.
             Dim gr2 As Graphics = Graphics.FromImage(bm2)
             gr2.DrawImage(bm1, 0, 0, New Rectangle(dx, dy, wid, hgt), GraphicsUnit.Pixel)
+            gr2.Dispose()
+            bm1.Dispose()
 
 
             Return bm2
@@ -225,6 +229,8 @@ Public Class Dialog24
             New Size(bm.Width + 2 * cap_frm.picCapturedImage.Left, _
                 (bm.Height + 2 * cap_frm.picCapturedImage.Top))
         cap_frm.ShowDialog()
+        cap_frm.Dispose()
+        bm.Dispose()
 
         ' ShowDialog is modal, so the buttons stay hidden until the capture window closes.
         after_print_case()

@@ -387,7 +387,9 @@ Public Class Dialog6
         ' Draw the Form on the Bitmap.
         ' Taken from the screen once it is repainted: Mono's DrawToBitmap paints none of the controls.
         Application.DoEvents()
-        Graphics.FromImage(bm_all).CopyFromScreen(Me.Location, Point.Empty, bm_all.Size)
+        Using screen As Graphics = Graphics.FromImage(bm_all)
+            screen.CopyFromScreen(Me.Location, Point.Empty, bm_all.Size)
+        End Using
 
 
         ' See whether we want to use the whole Bitmap or
@@ -413,6 +415,8 @@ Public Class Dialog6
         gr.DrawImage(bm_all, 0, 0, _
             New Rectangle(dx, dy, wid, hgt), _
             GraphicsUnit.Pixel)
+        gr.Dispose()
+        bm_all.Dispose()
 
         ' Return the result.
         Return bm_client
@@ -439,6 +443,8 @@ Public Class Dialog6
 
         ' Display the result.
         frm.ShowDialog()
+        frm.Dispose()
+        bm.Dispose()
 
         Call after_print_case()
     End Sub
