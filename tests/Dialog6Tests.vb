@@ -84,6 +84,7 @@ Public Class Dialog6Tests
         SetModel(5, 5)
         Dim d6 As Dialog6 = Entered(1, "0.8")
         d6.OK_Button.PerformClick()
+        ' Print, then the same beam again at the given height.
         d6.OK_Button.PerformClick()
         d6.TextBox9.Text = height
         d6.OK_Button.PerformClick()
