@@ -27,7 +27,9 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             If String.IsNullOrEmpty(fileName) Then fileName = DocumentName & ".png"
             Application.DoEvents()
             Using page As New Bitmap(printForm.ClientSize.Width, printForm.ClientSize.Height)
-                Graphics.FromImage(page).CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, page.Size)
+                Using screen As Graphics = Graphics.FromImage(page)
+                    screen.CopyFromScreen(printForm.PointToScreen(Point.Empty), Point.Empty, page.Size)
+                End Using
                 page.Save(fileName, Imaging.ImageFormat.Png)
             End Using
         End Sub
