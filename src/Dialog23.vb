@@ -29,7 +29,7 @@ Public Class Dialog23
                 ' Rows one and two share the title in Label6 and the diameter in Label5. Rows three
                 ' and four share Label12 and Label11. All four share the repetition in Label15. Val
                 ' reads leading digits only, so "12.5 m" gives 12.5, and an empty label gives 0.
-                SetInsertParameters(cmd, CStr(Val(Label1.Text)), CStr(Val(Label2.Text)), Trim(Label6.Text).ToString, CStr(Val(Label5.Text)), CStr(Val(Label15.Text)))
+                SetInsertParameters(cmd, CStr(Val(Label1.Text)), CStr(Val(Label2.Text)), Trim(Label6.Text), CStr(Val(Label5.Text)), CStr(Val(Label15.Text)))
                 cmd.ExecuteNonQuery()
                 Conn.Close()
                 ' The DataSet is cleared before each refill so it holds the table once, not one copy
@@ -41,7 +41,7 @@ Public Class Dialog23
                 strcomm2 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
                 Dim strValue2 = " values (?,?,?,?,?)"
                 cmd.CommandText = strcomm2 & strValue2
-                SetInsertParameters(cmd, CStr(Val(Label3.Text)), CStr(Val(Label4.Text)), Trim(Label6.Text).ToString, CStr(Val(Label5.Text)), CStr(Val(Label15.Text)))
+                SetInsertParameters(cmd, CStr(Val(Label3.Text)), CStr(Val(Label4.Text)), Trim(Label6.Text), CStr(Val(Label5.Text)), CStr(Val(Label15.Text)))
                 cmd.ExecuteNonQuery()
                 Conn.Close()
                 DataSet1.Clear()
@@ -51,7 +51,7 @@ Public Class Dialog23
                 strcomm3 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
                 Dim strValue3 = " values (?,?,?,?,?)"
                 cmd.CommandText = strcomm3 & strValue3
-                SetInsertParameters(cmd, CStr(Val(Label7.Text)), CStr(Val(Label8.Text)), Trim(Label12.Text).ToString, CStr(Val(Label11.Text)), CStr(Val(Label15.Text)))
+                SetInsertParameters(cmd, CStr(Val(Label7.Text)), CStr(Val(Label8.Text)), Trim(Label12.Text), CStr(Val(Label11.Text)), CStr(Val(Label15.Text)))
                 cmd.ExecuteNonQuery()
                 Conn.Close()
                 DataSet1.Clear()
@@ -61,7 +61,7 @@ Public Class Dialog23
                 strcomm4 = "INSERT INTO db(bar_Len,bar_number,title,bar_dia , bar_repetion) "
                 Dim strValue4 = " values (?,?,?,?,?)"
                 cmd.CommandText = strcomm4 & strValue4
-                SetInsertParameters(cmd, CStr(Val(Label9.Text)), CStr(Val(Label10.Text)), Trim(Label12.Text).ToString, CStr(Val(Label11.Text)), CStr(Val(Label15.Text)))
+                SetInsertParameters(cmd, CStr(Val(Label9.Text)), CStr(Val(Label10.Text)), Trim(Label12.Text), CStr(Val(Label11.Text)), CStr(Val(Label15.Text)))
                 cmd.ExecuteNonQuery()
 
                 Conn.Close()

@@ -43,7 +43,7 @@ Public Class Dialog24
                 insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label2.Text)))
                 ' Rows one and two share title Label6 and diameter Label5. Rows three and four share
                 ' Label12 and Label11. All four rows take their repetition from Label15.
-                insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text))
                 insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label5.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
                 ' If this throws, rows already inserted stay in the table and the remaining ones are
@@ -63,7 +63,7 @@ Public Class Dialog24
                 insertcommand.Parameters.Clear()
                 insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label3.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label4.Text)))
-                insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label6.Text))
                 insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label5.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
                 insertcommand.ExecuteNonQuery()
@@ -79,7 +79,7 @@ Public Class Dialog24
                 insertcommand.Parameters.Clear()
                 insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label7.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label8.Text)))
-                insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text))
                 insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label11.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
                 insertcommand.ExecuteNonQuery()
@@ -95,7 +95,7 @@ Public Class Dialog24
                 insertcommand.Parameters.Clear()
                 insertcommand.Parameters.AddWithValue("@bar_Len", CStr(Val(Label9.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_number", CStr(Val(Label10.Text)))
-                insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text).ToString)
+                insertcommand.Parameters.AddWithValue("@title", Trim(Label12.Text))
                 insertcommand.Parameters.AddWithValue("@bar_dia", CStr(Val(Label11.Text)))
                 insertcommand.Parameters.AddWithValue("@bar_repetion", CStr(Val(Label15.Text)))
                 insertcommand.ExecuteNonQuery()

@@ -60,7 +60,7 @@ Public Class Dialog6
 
             ' The row read is SelectedIndex + 1, so model B1 reads row 1. With nothing selected,
             ' SelectedIndex is -1 and row 0 is read.
-            If B(Val(ComboBox1.SelectedIndex) + 1, 1) = 0 Then
+            If B(ComboBox1.SelectedIndex + 1, 1) = 0 Then
                 MsgBox("You must go to beam models and enter RFT")
                 Exit Sub
             End If
@@ -112,7 +112,7 @@ Public Class Dialog6
             Dim t As Double
             t = Val(Me.TextBox5.Text) / 5
             If t - Val(Me.Label3.Text) * Math.Cos(Math.PI * Val(Me.TextBox8.Text) / 180) < 0.2 Then t = Val(Label3.Text) * Math.Cos(Math.PI * Val(Me.TextBox8.Text) / 180) + 0.2
-            Label25.Text = CDbl(Val(Me.TextBox5.Text)) - 2 * t
+            Label25.Text = Val(Me.TextBox5.Text) - 2 * t
             ' Top bar length, which is span minus 0.1.
             Label20.Text = Val(Me.TextBox5.Text) - 0.1
 
@@ -208,7 +208,7 @@ Public Class Dialog6
         ' Indices 1–12 come from the chosen model's row and index 0 stays unused. 1/2, 3/4 and 5/6
         ' are count/diameter of bottom, bent and top bars; 9 and 11 are stirrup rates.
         For i = 1 To 12
-            rft_q(i) = B(Val(ComboBox1.SelectedIndex) + 1, i)
+            rft_q(i) = B(ComboBox1.SelectedIndex + 1, i)
         Next
         Label32.Text = Lens(1).ToString + " m -->" + rft_q(5).ToString + "  dia   " + rft_q(6).ToString
         Label35.Text = Lens(1).ToString
