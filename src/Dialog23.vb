@@ -161,7 +161,7 @@ Public Class Dialog23
         End Using
 
         ' See if we want to include the borders.
-        If Include_borders Then
+        If include_borders Then
             Return full_form_bm
         End If
 
