@@ -146,7 +146,7 @@ Public Class Dialog6
                 Label54.Text = ""
             End If
 
-            ' Saving is allowed once per calculation; 1352 disables it again.
+            ' Saving is allowed once per calculation; Send to database disables it again.
             Button2.Enabled = True
 
             Me.OK_Button.Text = "Print"
